@@ -1,0 +1,92 @@
+Imports System.Reflection
+
+Public Class Dump
+
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.AssemblyTableAdapter1.Fill(Me.TestDataSet1._Assembly)
+
+    End Sub
+
+
+   
+    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
+        ' Clear empties every table of the data set, not only Assembly, before the grid is
+        ' refilled.
+        Me.TestDataSet1.Clear()
+        Me.AssemblyTableAdapter1.Fill(Me.TestDataSet1._Assembly)
+
+    End Sub
+
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        ' The name is cleared first so that cancelling the dialog leaves it empty and nothing is
+        ' stored.
+        OpenFileDialog1.FileName = ""
+        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.FileName = "" Then Exit Sub
+
+
+        ' A fresh key is made on each run, so adding the same file twice stores it twice.
+        Dim g As Guid = Guid.NewGuid
+        Dim ass As Assembly
+        Try
+            ' On failure only a message is shown and no row is written.
+            ass = Assembly.LoadFrom(OpenFileDialog1.FileName)
+        Catch ex As Exception
+            MsgBox("Невозможно прочитать сборку" & vbNewLine & OpenFileDialog1.FileName & ex.Message)
+            Exit Sub
+        End Try
+
+        ' The assembly row is written before any type is read, and g is repeated as the first
+        ' value of every class row that belongs to it.
+        Me.AssemblyTableAdapter1.Insert(g.ToString, ass.GetName.CodeBase.ToString, ass.GetName.EscapedCodeBase.ToString, ass.GetName.Flags.ToString, ass.GetName.FullName.ToString, ass.GetName.HashAlgorithm.ToString, "", ass.GetName.Name.ToString, ass.GetName.ProcessorArchitecture.ToString, ass.GetName.Version.ToString, ass.GetName.VersionCompatibility.ToString, ass.GetName.CultureInfo.ToString)
+        Dim types() As Type = ass.GetExportedTypes
+        For Each t As System.Type In types
+            ' Each type gets its own key, and its parameter rows carry this key as their first
+            ' value.
+            Dim i As Guid = Guid.NewGuid
+
+            ' Convert.ToString and the appended "" turn a Nothing BaseType, StructLayoutAttribute
+            ' or Namespace into an empty string, so interfaces and types without a namespace do
+            ' not stop the loop.
+            ClassTableAdapter1.Insert(g.ToString, i.ToString, "", t.AssemblyQualifiedName.ToString, t.Attributes.ToString, Convert.ToString(t.BaseType), t.ContainsGenericParameters.ToString, "", "", "", "", "", "", "", "", t.FullName.ToString, "", "", t.GUID.ToString, t.HasElementType.ToString, "", t.IsAbstract.ToString, t.IsAnsiClass.ToString, t.IsArray.ToString, t.IsAutoClass.ToString, t.IsAutoLayout.ToString, t.IsByRef.ToString, t.IsClass.ToString, t.IsCOMObject.ToString, t.IsContextful.ToString, t.IsEnum.ToString, t.IsExplicitLayout.ToString, t.IsGenericParameter.ToString, t.IsGenericType.ToString, t.IsGenericTypeDefinition.ToString, t.IsImport.ToString, t.IsInterface.ToString, t.IsLayoutSequential.ToString, t.IsMarshalByRef.ToString, _
+                                 t.IsNested.ToString, t.IsNestedAssembly.ToString, t.IsNestedFamANDAssem.ToString, t.IsNestedFamily.ToString, t.IsNestedFamORAssem.ToString, t.IsNestedPrivate.ToString, t.IsNestedPublic.ToString, t.IsNotPublic.ToString, t.IsPointer.ToString, t.IsPrimitive.ToString, t.IsPublic.ToString, t.IsSealed.ToString, t.IsSerializable.ToString, t.IsSpecialName.ToString, t.IsUnicodeClass.ToString, t.IsValueType.ToString, t.IsVisible.ToString, t.MemberType.ToString, t.MetadataToken.ToString, "", t.Module.ToString, t.Name.ToString, t.Namespace & "", "", Convert.ToString(t.StructLayoutAttribute), t.TypeHandle.ToString, "", t.UnderlyingSystemType.ToString)
+
+            For Each m As System.Reflection.MemberInfo In t.GetMembers
+
+
+
+
+
+
+
+                Select Case m.MemberType
+                    Case System.Reflection.MemberTypes.Constructor
+                    Case System.Reflection.MemberTypes.Custom
+                    Case System.Reflection.MemberTypes.Event
+                    Case System.Reflection.MemberTypes.Field
+                    Case System.Reflection.MemberTypes.Method
+                        ' Only methods store parameters; constructors fall into their own empty
+                        ' case.
+                        Dim my As System.Reflection.MethodInfo = m
+                        For Each pp As ParameterInfo In my.GetParameters
+                           
+                           MetodParmTableAdapter1.Insert(i.ToString, pp.Attributes.ToString, pp.DefaultValue.ToString, pp.IsIn.ToString, pp.IsLcid.ToString, pp.IsOptional.ToString, pp.IsOut.ToString, pp.IsRetval.ToString, pp.Member.ToString, pp.MetadataToken.ToString, pp.Name.ToString, "", pp.ParameterType.ToString, pp.Position.ToString, pp.RawDefaultValue.ToString, "")
+                         Next
+
+                    Case System.Reflection.MemberTypes.NestedType
+                    Case System.Reflection.MemberTypes.Property
+                        Dim p As System.Reflection.PropertyInfo = m
+                        For Each it As System.Reflection.MethodInfo In p.GetAccessors
+                            Dim sss As String = it.Name
+                        Next
+                    Case System.Reflection.MemberTypes.TypeInfo
+                    Case Else
+                        Stop
+                End Select
+
+
+            Next
+
+        Next
+    End Sub
+End Class
