@@ -264,7 +264,7 @@ Namespace TESTDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.SqlClient.SqlConnection()
-            Me._connection.ConnectionString = Global.DumpExe.My.MySettings.Default.TESTConnectionString
+            Me._connection.ConnectionString = Global.DumpExe.My.Settings.TESTConnectionString
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
