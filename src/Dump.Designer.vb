@@ -70,6 +70,8 @@ Partial Class Dump
         '
         'DataGridView1
         '
+        'Mono's grid loses the rows that Fill loads when it has a new-row line, so it has none
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.i, Me.j, Me.FullName, Me.Name1})
         Me.DataGridView1.DataMember = "Assembly"
