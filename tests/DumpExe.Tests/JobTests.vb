@@ -63,9 +63,7 @@ Public Class JobTests
         IO.File.Delete(text)
         Assert.Single(shown)
         Assert.StartsWith("Невозможно прочитать сборку" & vbNewLine & text, shown(0))
-        For Each table As String In {"Assembly", "Class", "MetodParm"}
-            Assert.Equal(0, Query("SELECT COUNT(*) FROM dbo." & table).Rows(0)(0))
-        Next
+        AssertNothingStored()
     End Sub
 
     <Fact>

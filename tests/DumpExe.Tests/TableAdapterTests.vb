@@ -12,9 +12,7 @@ Public Class TableAdapterTests
         Assert.Equal("j", Assert.Throws(Of ArgumentNullException)(Sub() Call New AssemblyTableAdapter().Insert(Nothing, s, s, s, s, s, s, s, s, s, s, s)).ParamName)
         Assert.Equal("ToAsm", Assert.Throws(Of ArgumentNullException)(Sub() Call New ClassTableAdapter().Insert(Nothing, "c1", s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s)).ParamName)
         Assert.Equal("ToClass", Assert.Throws(Of ArgumentNullException)(Sub() Call New MetodParmTableAdapter().Insert(Nothing, s, s, s, s, s, s, s, s, s, s, s, s, s, s, s)).ParamName)
-        For Each table As String In {"Assembly", "Class", "MetodParm"}
-            Assert.Equal(0, Query("SELECT COUNT(*) FROM dbo." & table).Rows(0)(0))
-        Next
+        AssertNothingStored()
     End Sub
 
     <Fact>

@@ -27,6 +27,12 @@ Public Module TestDatabase
         End Using
     End Function
 
+    Public Sub AssertNothingStored()
+        For Each table As String In {"Assembly", "Class", "MetodParm"}
+            Xunit.Assert.Equal(0, Query("SELECT COUNT(*) FROM dbo." & table).Rows(0)(0))
+        Next
+    End Sub
+
     Public Function ShowDump() As Global.DumpExe.Dump
         Dim form As New Global.DumpExe.Dump
         form.Show()
