@@ -70,7 +70,7 @@ Public Class Dump
                         Dim my As System.Reflection.MethodInfo = m
                         For Each pp As ParameterInfo In my.GetParameters
                            
-                           MetodParmTableAdapter1.Insert(i.ToString, pp.Attributes.ToString, pp.DefaultValue.ToString, pp.IsIn.ToString, pp.IsLcid.ToString, pp.IsOptional.ToString, pp.IsOut.ToString, pp.IsRetval.ToString, pp.Member.ToString, pp.MetadataToken.ToString, pp.Name.ToString, "", pp.ParameterType.ToString, pp.Position.ToString, pp.RawDefaultValue.ToString, "")
+                           MetodParmTableAdapter1.Insert(i.ToString, pp.Attributes.ToString, Convert.ToString(pp.DefaultValue), pp.IsIn.ToString, pp.IsLcid.ToString, pp.IsOptional.ToString, pp.IsOut.ToString, pp.IsRetval.ToString, pp.Member.ToString, pp.MetadataToken.ToString, pp.Name.ToString, "", pp.ParameterType.ToString, pp.Position.ToString, Convert.ToString(pp.RawDefaultValue), "")
                          Next
 
                     Case System.Reflection.MemberTypes.NestedType

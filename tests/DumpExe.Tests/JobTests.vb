@@ -44,6 +44,9 @@ Public Class JobTests
             Assert.Equal(parameters, rows.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Member")) & " " & CStr(r("Name"))).OrderBy(Function(n) n).ToArray())
         Next
         Assert.Equal(Query("SELECT COUNT(*) FROM dbo.MetodParm").Rows(0)(0), Query("SELECT COUNT(*) FROM dbo.MetodParm m JOIN dbo.Class c ON c.j = m.ToClass").Rows(0)(0))
+        ' ChooseFile's optional path defaults to Nothing, which is stored as an empty string.
+        Dim path As DataTable = Query("SELECT DefaultValue, RawDefaultValue FROM dbo.MetodParm WHERE Name = @p0 AND Member LIKE @p1", "path", "%ChooseFile%")
+        Assert.Equal({"", ""}, path.Rows.Cast(Of DataRow).Single().ItemArray)
     End Sub
 
     <Fact>
@@ -56,7 +59,7 @@ Public Class JobTests
             Using Answer(ChooseFile(text), ReadMessage(shown))
                 form.ToolStripButton1.PerformClick()
             End Using
-            Using Answer(ChooseFile(Nothing), ReadMessage(shown))
+            Using Answer(ChooseFile(), ReadMessage(shown))
                 form.ToolStripButton1.PerformClick()
             End Using
         End Using

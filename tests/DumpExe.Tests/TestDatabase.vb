@@ -68,7 +68,7 @@ Public Module TestDatabase
     End Function
 
     ' Types a path into the file dialog and opens it, or cancels the dialog when path is Nothing.
-    Public Function ChooseFile(ByVal path As String) As Action(Of Form)
+    Public Function ChooseFile(Optional ByVal path As String = Nothing) As Action(Of Form)
         Return Sub(dialog)
                    For Each box As ComboBox In dialog.Controls.OfType(Of ComboBox)()
                        If box.DropDownStyle = ComboBoxStyle.DropDown Then box.Text = path
