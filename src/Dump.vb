@@ -28,18 +28,27 @@ Public Class Dump
         ' A fresh key is made on each run, so adding the same file twice stores it twice.
         Dim g As Guid = Guid.NewGuid
         Dim ass As Assembly
+        Dim types() As Type
         Try
-            ' On failure only a message is shown and no row is written.
+            ' On failure only a message is shown and no row is written. A type whose base type,
+            ' field or method parameter lies in a dependency that can't be loaded fails here too:
+            ' the exported types are read, each laid out and each method's parameters read.
             ass = Assembly.LoadFrom(OpenFileDialog1.FileName)
+            types = ass.GetExportedTypes
+            For Each t As System.Type In types
+                Dim layout As System.Runtime.InteropServices.StructLayoutAttribute = t.StructLayoutAttribute
+                For Each m As System.Reflection.MethodInfo In t.GetMethods
+                    m.GetParameters()
+                Next
+            Next
         Catch ex As Exception
             MsgBox("Невозможно прочитать сборку" & vbNewLine & OpenFileDialog1.FileName & ex.Message)
             Exit Sub
         End Try
 
-        ' The assembly row is written before any type is read, and g is repeated as the first
+        ' The assembly row is written after its types were read, and g is repeated as the first
         ' value of every class row that belongs to it.
         Me.AssemblyTableAdapter1.Insert(g.ToString, ass.GetName.CodeBase.ToString, ass.GetName.EscapedCodeBase.ToString, ass.GetName.Flags.ToString, ass.GetName.FullName.ToString, ass.GetName.HashAlgorithm.ToString, "", ass.GetName.Name.ToString, ass.GetName.ProcessorArchitecture.ToString, ass.GetName.Version.ToString, ass.GetName.VersionCompatibility.ToString, ass.GetName.CultureInfo.ToString)
-        Dim types() As Type = ass.GetExportedTypes
         For Each t As System.Type In types
             ' Each type gets its own key, and its parameter rows carry this key as their first
             ' value.

@@ -50,22 +50,31 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub AddStoresNothingWhenTheFileIsNoAssemblyOrTheDialogIsCancelled()
+    Public Sub AddStoresNothingWhenTheFileIsNoAssemblyOrADependencyIsMissingOrTheDialogIsCancelled()
         UseNewDatabase()
         Dim text As String = IO.Path.GetTempFileName()
         IO.File.WriteAllText(text, "no assembly")
+        ' Then libraries whose base type, field type or method parameter type can't be loaded.
+        Dim files() As String = {text,
+            LibraryWithMissingDependency(Sub(type, missing) type.SetParent(missing)),
+            LibraryWithMissingDependency(Sub(type, missing) type.DefineField("field", missing, FieldAttributes.Private)),
+            LibraryWithMissingDependency(Sub(type, missing) type.DefineMethod("Take", MethodAttributes.Public, Nothing, {missing}).GetILGenerator().Emit(Emit.OpCodes.Ret))}
         Dim shown As New List(Of String)
         Using form As DumpExe.Dump = ShowDump()
-            Using Answer(ChooseFile(text), ReadMessage(shown))
-                form.ToolStripButton1.PerformClick()
-            End Using
+            For Each file As String In files
+                Using Answer(ChooseFile(file), ReadMessage(shown))
+                    form.ToolStripButton1.PerformClick()
+                End Using
+            Next
             Using Answer(ChooseFile(), ReadMessage(shown))
                 form.ToolStripButton1.PerformClick()
             End Using
         End Using
         IO.File.Delete(text)
-        Assert.Single(shown)
-        Assert.StartsWith("Невозможно прочитать сборку" & vbNewLine & text, shown(0))
+        Assert.Equal(files.Length, shown.Count)
+        For k As Integer = 0 To files.Length - 1
+            Assert.StartsWith("Невозможно прочитать сборку" & vbNewLine & files(k), shown(k))
+        Next
         AssertNothingStored()
     End Sub
 

@@ -77,6 +77,22 @@ Public Module TestDatabase
                End Sub
     End Function
 
+    ' Saves a library whose public type uses, as use makes it, a type of a dependency that is
+    ' never saved, and returns the library's path.
+    Public Function LibraryWithMissingDependency(ByVal use As Action(Of Emit.TypeBuilder, Type)) As String
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+        Dim name As String = "L" & Guid.NewGuid().ToString("N")
+        IO.Directory.CreateDirectory(folder)
+        Dim dependency As Emit.AssemblyBuilder = AppDomain.CurrentDomain.DefineDynamicAssembly(New AssemblyName(name & "Dependency"), Emit.AssemblyBuilderAccess.Save, folder)
+        Dim missing As Type = dependency.DefineDynamicModule(name & "Dependency", name & "Dependency.dll").DefineType("Missing", TypeAttributes.Public).CreateType()
+        Dim library As Emit.AssemblyBuilder = AppDomain.CurrentDomain.DefineDynamicAssembly(New AssemblyName(name), Emit.AssemblyBuilderAccess.Save, folder)
+        Dim type As Emit.TypeBuilder = library.DefineDynamicModule(name, name & ".dll").DefineType("Uses", TypeAttributes.Public)
+        use(type, missing)
+        type.CreateType()
+        library.Save(name & ".dll")
+        Return IO.Path.Combine(folder, name & ".dll")
+    End Function
+
     ' Keeps the text of a message box (Mono's MessageBoxForm holds it in msgbox_text), then closes it.
     Public Function ReadMessage(ByVal shown As List(Of String)) As Action(Of Form)
         Return Sub(box)
