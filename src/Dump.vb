@@ -84,10 +84,6 @@ Public Class Dump
 
                     Case System.Reflection.MemberTypes.NestedType
                     Case System.Reflection.MemberTypes.Property
-                        Dim p As System.Reflection.PropertyInfo = m
-                        For Each it As System.Reflection.MethodInfo In p.GetAccessors
-                            Dim sss As String = it.Name
-                        Next
                     Case System.Reflection.MemberTypes.TypeInfo
                     Case Else
                         Stop
